@@ -109,16 +109,16 @@ Public Class Form1Tests
         Assert.Equal("", form.Output_text_box.Text)
         Assert.Equal("", form.result_number_Label.Text)
 
-        For Each box In {form.head_TextBox, form.end_TextBox, form.search_TextBox1, form.search_TextBox2,
-                         form.search_TextBox3, form.replace_TextBox1, form.replace_TextBox2, form.replace_TextBox3}
+        Dim boxes = {form.head_TextBox, form.end_TextBox, form.search_TextBox1, form.search_TextBox2,
+                     form.search_TextBox3, form.replace_TextBox1, form.replace_TextBox2, form.replace_TextBox3}
+        For Each box In boxes
             box.Text = "x"
         Next
         form.head_clean_btn.PerformClick()
         form.end_clean_btn.PerformClick()
         form.search_clean_btn.PerformClick()
         form.replace_clean_btn.PerformClick()
-        For Each box In {form.head_TextBox, form.end_TextBox, form.search_TextBox1, form.search_TextBox2,
-                         form.search_TextBox3, form.replace_TextBox1, form.replace_TextBox2, form.replace_TextBox3}
+        For Each box In boxes
             Assert.Equal("", box.Text)
         Next
     End Sub
