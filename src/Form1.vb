@@ -181,7 +181,7 @@ Public Class Form1
                 tempString = String.Empty
                 For Each s As String In outputList
                     If Not String.IsNullOrEmpty(s.Trim) Then
-                        tempString += "'" + s.Trim + "', "
+                        tempString += "'" + s.Trim.Replace("'", "''") + "', "
                     End If
                 Next
                 tempString = "NOT IN (" + tempString.Substring(0, tempString.Length - 2) + ")"
@@ -192,7 +192,7 @@ Public Class Form1
             If IN_CheckBox.Checked Then
                 tempString = String.Empty
                 For Each s As String In outputList
-                    tempString += "'" + s.Trim + "', "
+                    tempString += "'" + s.Trim.Replace("'", "''") + "', "
                 Next
                 tempString = "IN (" + tempString.Substring(0, tempString.Length - 2) + ")"
                 outputString = tempString
@@ -291,7 +291,7 @@ Public Class Form1
             For Each strLine In theValue
                 If Not strLine.IndexOf(vbTab) < 0 Then
                     outputString2 += "('"
-                    outputString2 += strLine.Replace(vbTab, "', '")
+                    outputString2 += strLine.Replace("'", "''").Replace(vbTab, "', '")
                     ' Every value row ends with ")," plus CRLF. These last 3 characters are
                     ' removed after the loop and replaced with ";".
                     outputString2 += "')," & vbCrLf
@@ -345,7 +345,7 @@ Public Class Form1
             Dim tempName() As String = orgName(0).Split(vbTab)
             Dim tempValue() As String = orgValue(0).Split(vbTab)
             For iCount As Integer = 0 To tempName.Count - 1
-                OutputString += tempName(iCount) & " = '" & tempValue(iCount) & "' , "
+                OutputString += tempName(iCount) & " = '" & tempValue(iCount).Replace("'", "''") & "' , "
             Next
 
             ' Drops the trailing " , ". "Id<TAB>Name" with "1<TAB>Tom" gives SET Id = '1' , Name =
@@ -368,7 +368,7 @@ Public Class Form1
             Dim tempName() As String = orgName(0).Split(vbTab)
             Dim tempValue() As String = orgValue(0).Split(vbTab)
             For iCount As Integer = 0 To tempName.Count - 1
-                OutputString += tempName(iCount) & " = '" & tempValue(iCount) & "' AND "
+                OutputString += tempName(iCount) & " = '" & tempValue(iCount).Replace("'", "''") & "' AND "
             Next
 
             ' Drops the trailing " AND " (5 characters), giving WHERE Id = '1' AND Name = 'Tom'.

@@ -86,11 +86,11 @@ Public Class Form1Tests
 
         form.remove_break_CheckBox.Checked = False
         form.NOT_IN_CheckBox.Checked = True
-        Assert.Equal({"NOT IN ('a', 'b')"}, Format("a", "", " b "))
+        Assert.Equal({"NOT IN ('a', 'O''b')"}, Format("a", "", " O'b "))
 
         form.NOT_IN_CheckBox.Checked = False
         form.IN_CheckBox.Checked = True
-        Assert.Equal({"IN ('a', '', 'b')"}, Format("a", "", " b "))
+        Assert.Equal({"IN ('a', '', 'O''b')"}, Format("a", "", " O'b "))
     End Sub
 
     <Fact>
@@ -126,17 +126,17 @@ Public Class Form1Tests
     <Fact>
     Public Sub InsertsOneRowPerValueLineWithATab()
         Assert.Equal("INSERT INTO t (Id, Name)" & vbCrLf & "VALUES" & vbCrLf &
-                     "('1', 'Tom')," & vbCrLf & "('2', 'Ann');",
-                     FormatSql("t", "Id" & vbTab & "Name", "1" & vbTab & "Tom" & vbCrLf & "no tab" & vbCrLf & "2" & vbTab & "Ann"))
+                     "('1', 'Tom')," & vbCrLf & "('2', 'O''Brien');",
+                     FormatSql("t", "Id" & vbTab & "Name", "1" & vbTab & "Tom" & vbCrLf & "no tab" & vbCrLf & "2" & vbTab & "O'Brien"))
     End Sub
 
     <Fact>
     Public Sub UpdatesFromTheFirstLinesWithWhere()
         form.RadioButton2.Checked = True
-        CheckWhere("Id" & vbTab & "Name", "1" & vbTab & "Tom")
+        CheckWhere("Id" & vbTab & "Name", "1" & vbTab & "O'Brien")
 
-        Assert.Equal("UPDATE t" & vbCrLf & "SET Id = '1' , Name = 'Tom'" & vbCrLf & "WHERE Id = '1' AND Name = 'Tom';",
-                     FormatSql(" t ", "Id" & vbTab & "Name" & vbCrLf & "x", "1" & vbTab & "Tom" & vbCrLf & "9"))
+        Assert.Equal("UPDATE t" & vbCrLf & "SET Id = '1' , Name = 'O''Brien'" & vbCrLf & "WHERE Id = '1' AND Name = 'O''Brien';",
+                     FormatSql(" t ", "Id" & vbTab & "Name" & vbCrLf & "x", "1" & vbTab & "O'Brien" & vbCrLf & "9"))
     End Sub
 
     <Fact>
