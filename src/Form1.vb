@@ -385,13 +385,13 @@ Public Class Form1
     End Sub
 
     'column名稱清除
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles column_name_clean_btn.Click
+    Private Sub column_name_clean_btn_Click(sender As Object, e As EventArgs) Handles column_name_clean_btn.Click
         column_name_text_box.Clear()
     End Sub
 
 
     'column值清除
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles column_value_clean_btn.Click
+    Private Sub column_value_clean_btn_Click(sender As Object, e As EventArgs) Handles column_value_clean_btn.Click
         column_value_text_box.Clear()
     End Sub
 
