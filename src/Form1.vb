@@ -4,12 +4,12 @@ Public Class Form1
     Private outputString As String = String.Empty
 
     '----分段時會使用到的類別字串集合(備用)----
-    Private tempList As New List(Of String)
     ''' <summary>
     ''' tempList is cleared at the start of every step, so each step copies it with ToList before
     ''' handing it to outputList. Assigning tempList directly would let the next Clear empty
     ''' outputList as well.
     ''' </summary>
+    Private tempList As New List(Of String)
     Private tempString As String = String.Empty
 
     '----分段句型專用----
